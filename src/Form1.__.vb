@@ -152,6 +152,9 @@ Public Class FormSetting
         My.Settings.Color他 = currentColor他
         My.Settings.Color済 = currentColor済
         My.Settings.DirectoryPath = currentDirectoryPath
+        ' Reset also wrote the defaults to the stored settings, so the restored values are stored
+        ' again and what was saved stays until the save button.
+        My.Settings.Save()
     End Sub
     ' --------------------------------------------------------------------------------------------------------------------------------------------
     ' --------------------------------------------------------------------------------------------------------------------------------------------

@@ -68,6 +68,7 @@ Public Class MapTests
         Dim seen As New List(Of Object)
         Try
             Settings.Color森 = Color.Black
+            Settings.Save()
             Using form = ShowMap()
                 Dim timer As New Timer With {.Interval = 200}
                 AddHandler timer.Tick,
@@ -77,7 +78,7 @@ Public Class MapTests
                         Try
                             seen.AddRange({dlg.Right, dlg.Top, dlg.txtDirectory.Text, dlg.Panel3.BackColor, dlg.LblVer.Text})
                             dlg.BtnReset.PerformClick()
-                            seen.AddRange({dlg.Panel3.BackColor, dlg.txtDirectory.Text, Settings.Color森})
+                            seen.AddRange({dlg.Panel3.BackColor, dlg.txtDirectory.Text, Settings.Color森, New Global.RoKojoNavi.My.MySettings().Color森})
                             dlg.txtDirectory.Text = folder
                             dlg.btnSave.PerformClick()
                         Finally
@@ -89,7 +90,7 @@ Public Class MapTests
 
                 Dim version = "Ver 0.1." & File.GetLastWriteTime(GetType(Form1).Assembly.Location).ToString("yyMMdd")
                 Assert.Equal({form.Right, form.Top, saved("DirectoryPath"), Color.Black, version,
-                              Color.LightGreen, ".", Color.Black}, seen.ToArray())
+                              Color.LightGreen, ".", Color.Black, Color.Black}, seen.ToArray())
                 Settings.Reload()
                 Assert.Equal(Color.LightGreen, Settings.Color森)
                 Assert.Equal(folder, Settings.DirectoryPath)
