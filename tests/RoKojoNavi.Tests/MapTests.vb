@@ -70,6 +70,7 @@ Public Class MapTests
             Settings.Color森 = Color.Black
             Settings.Save()
             Using form = ShowMap()
+                ' 設定 shows the dialog modally, so a timer works it from inside the dialog's loop.
                 Dim timer As New Timer With {.Interval = 200}
                 AddHandler timer.Tick,
                     Sub()
