@@ -308,9 +308,9 @@ Public Class Form1
         ' Repeated painting is harmless because it sets the same colour again.
         For Each fi In FileInfos
             ' ログ読込
-            Dim lines = File.ReadAllLines(fi.FullName, Encoding.GetEncoding("Shift_JIS"))
+            Dim lines = ReadAllLinesSafe(fi.FullName)
 
-            For i As Integer = lines.Length - 1 To 0 Step -1
+            For i As Integer = lines.Count - 1 To 0 Step -1
                 Dim line = lines(i)
 
                 If line.Contains("の全てのモンスターが倒されました") Then
