@@ -465,6 +465,7 @@ Public Class Form1
         tDlg.Location = New Point(Me.Location.X + Me.Width - tDlg.Width, Me.Location.Y + tY)
 
         tDlg.ShowDialog()
+        tDlg.Dispose()
 
         '色設定が終わったらマップを更新
         For Each tRoomEntry As RoomEntry In gRoomCsv
@@ -508,11 +509,12 @@ Public Class Form1
 
             ' テキストがある場合は中央に描画
             If Not String.IsNullOrEmpty(CellText) Then
-                Dim sf As New StringFormat() With {
+                Using sf As New StringFormat() With {
                     .Alignment = StringAlignment.Center,
                     .LineAlignment = StringAlignment.Center
                 }
-                e.Graphics.DrawString(CellText, Font, Brushes.Black, ClientRectangle, sf)
+                    e.Graphics.DrawString(CellText, Font, Brushes.Black, ClientRectangle, sf)
+                End Using
             End If
 
         End Sub
