@@ -231,19 +231,19 @@ Public Class Form1
         For Each tLine As String In ReadAllLinesSafe(csvPath)
             If String.IsNullOrWhiteSpace(tLine) Then Continue For
 
-            Dim tColmuns As String() = tLine.Split(",")
+            Dim tColumns As String() = tLine.Split(",")
 
             ' Lines with fewer than four columns are skipped. A non-numeric X or Y makes
             ' Integer.Parse throw.
-            If tColmuns.Length >= 4 Then
+            If tColumns.Length >= 4 Then
                 '部屋名
-                Dim tName As String = tColmuns(0).Trim()
+                Dim tName As String = tColumns(0).Trim()
                 'X座標
-                Dim tX As Integer = Integer.Parse(tColmuns(1).Trim())
+                Dim tX As Integer = Integer.Parse(tColumns(1).Trim())
                 'Y座標
-                Dim tY As Integer = Integer.Parse(tColmuns(2).Trim())
+                Dim tY As Integer = Integer.Parse(tColumns(2).Trim())
                 '色コード
-                Dim tColor As String = tColmuns(3).Trim()
+                Dim tColor As String = tColumns(3).Trim()
 
                 result.Add(Form1.RoomEntry.Create(tName, tX, tY, tColor))
             End If
@@ -286,21 +286,21 @@ Public Class Form1
 
 
         'モード
-        Dim tValiditySec As Date
+        Dim tValidFrom As Date
         ' Mode 0 reads only logs written since the form was shown. Any other mode reads logs from
         ' the last three hours.
         If (gType = 0) Then
             '起動時から
-            tValiditySec = gStartTime
+            tValidFrom = gStartTime
         Else
             '直近3時間
-            tValiditySec = Date.Now.AddHours(-3)
+            tValidFrom = Date.Now.AddHours(-3)
         End If
 
         ' ソート基準が存在する日付時刻なのであえて並行処理は使わない
         Dim FileInfos = Directory.GetFiles(folderPath, "*.txt", SearchOption.TopDirectoryOnly).
         Select(Function(f) New FileInfo(f)).
-        Where(Function(fi) fi.LastWriteTime >= tValiditySec).
+        Where(Function(fi) fi.LastWriteTime >= tValidFrom).
         OrderByDescending(Function(fi) fi.LastWriteTime).
         Take(50)
 
