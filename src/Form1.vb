@@ -281,10 +281,6 @@ Public Class Form1
     ''' <param name="folderPath"></param>
     Public Sub ParseLog(folderPath As String)
 
-        'ログが何もないときのデフォルト戻し
-        Dim tListEmpty As New List(Of String)
-
-
         'モード
         Dim tValidFrom As Date
         ' Mode 0 reads only logs written since the form was shown. Any other mode reads logs from
@@ -460,9 +456,8 @@ Public Class Form1
         Dim tDlg As New FormSetting()
         tDlg.StartPosition = FormStartPosition.Manual
 
-        Dim tY As Integer = 0
         ' The dialog's right edge is aligned with the main form's right edge, at the form's top.
-        tDlg.Location = New Point(Me.Location.X + Me.Width - tDlg.Width, Me.Location.Y + tY)
+        tDlg.Location = New Point(Me.Location.X + Me.Width - tDlg.Width, Me.Location.Y)
 
         tDlg.ShowDialog()
         tDlg.Dispose()
