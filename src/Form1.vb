@@ -17,18 +17,18 @@ Public Class Form1
     ''' Maps each colour code used in Room.csv to its settings name. "済" is the code ParseLog uses
     ''' for cleared rooms.
     ''' </summary>
-    Private gColorTable As ValueTuple(Of String, String)() = {
-        New ValueTuple(Of String, String)("ジ", "Colorジ"),
-        New ValueTuple(Of String, String)("庭", "Color庭"),
-        New ValueTuple(Of String, String)("森", "Color森"),
-        New ValueTuple(Of String, String)("回", "Color回"),
-        New ValueTuple(Of String, String)("エ", "Colorエ"),
-        New ValueTuple(Of String, String)("渓", "Color渓"),
-        New ValueTuple(Of String, String)("市", "Color市"),
-        New ValueTuple(Of String, String)("白", "Color白"),
-        New ValueTuple(Of String, String)("黒", "Color黒"),
-        New ValueTuple(Of String, String)("他", "Color他"),
-        New ValueTuple(Of String, String)("済", "Color済")
+    Private gColorTable As (String, String)() = {
+        ("ジ", "Colorジ"),
+        ("庭", "Color庭"),
+        ("森", "Color森"),
+        ("回", "Color回"),
+        ("エ", "Colorエ"),
+        ("渓", "Color渓"),
+        ("市", "Color市"),
+        ("白", "Color白"),
+        ("黒", "Color黒"),
+        ("他", "Color他"),
+        ("済", "Color済")
     }
 
 #Region "変数"
