@@ -5,7 +5,7 @@ Public Class FormSetting
     '                                          フォームロード
     ' --------------------------------------------------------------------------------------------------------------------------------------------
     ' --------------------------------------------------------------------------------------------------------------------------------------------
-    Private Sub SettingsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' テキストボックスに保存されているディレクトリパスを表示
         txtDirectory.Text = My.Settings.DirectoryPath
         ' Each panel only displays a colour, and Save reads it back from BackColor. This order of
