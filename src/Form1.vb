@@ -372,17 +372,17 @@ Public Class Form1
 
                 ' Room.csv names must include the brackets, because gMapList keys are built from
                 ' them with spaces removed and the lookup key here is always "[...]".
-                Dim tName = gMapList(tRoomName)
+                Dim tRoom = gMapList(tRoomName)
 
                 ' Cells are stored as "x,y" strings so each cell can test its four neighbours. For
                 ' a room at (3,4) and (4,4), the first cell loses its right border and the second
                 ' loses its left, so only the room's outline is drawn.
                 Dim tPointSet = New HashSet(Of String)(
-                                 tName.Points.
+                                 tRoom.Points.
                                  Select(Function(p) $"{p.X},{p.Y}")
                                )
 
-                For Each p In tName.Points
+                For Each p In tRoom.Points
                     ' X is the column and Y is the row, matching GetControlFromPosition(column,
                     ' row).
                     Dim c As Control = TableLayoutPanel1.GetControlFromPosition(p.X, p.Y)
